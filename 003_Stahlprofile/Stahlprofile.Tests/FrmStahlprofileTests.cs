@@ -73,7 +73,7 @@ namespace Stahlprofile.Tests
 
         [Theory]
         [InlineData(false, "Npl,d =  1174.5 kN", "Mpl,y,d =  93.7 kNm", "Vpl,z,d =  155.6 kN", "Mpl,z,d =  36.4 kNm", "Vpl,y,d =  503.9 kN", "HEA 200, S 235, DIN 18800")]
-        [InlineData(true, "Npl,d =  1150 kN", "Mpl,y,d =  91.8 kNm", "Vpl,z,d =  223 kN", "Mpl,z,d =  43.1 kNm", "Vpl,y,d =  493.4 kN", "HEA 200, S 235, EC3")]
+        [InlineData(true, "Npl,d =  1150 kN", "Mpl,y,d =  91.8 kNm", "Vpl,z,d =  223 kN", "Mpl,z,d =  43.5 kNm", "Vpl,y,d =  493.4 kN", "HEA 200, S 235, EC3")]
         public void Calculate_ShowsResistancesAndSectionOfTheChosenProfile(bool ec3, string npl, string mply, string vplz, string mplz, string vply, string used)
         {
             Calculate("HEA 200", ec3);

@@ -111,7 +111,7 @@ namespace Stahlprofile
             //Vz
             Vplzd = (float)((db_A - 2 * Ast + (db_s + 2 * db_r) * db_t / 100) * fyd / Math.Sqrt(3));
             //Mz
-            Mplzd = (float)((Ast * db_b / 20 + Asy * db_s / 40 + 4 * T * (db_s / 20 - 0.223 * db_r / 10)) * fyd / 100);
+            Mplzd = (float)((Ast * db_b / 20 + Asy * db_s / 40 + 4 * T * (db_s / 20 + 0.223 * db_r / 10)) * fyd / 100);
             //Vy
             Vplyd = (float)(2 * Ast * fyd / Math.Sqrt(3));
         }
