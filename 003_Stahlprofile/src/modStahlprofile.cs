@@ -85,8 +85,8 @@ namespace Stahlprofile
 
         public static void plastSchn_EC3()
         {
-            // Ast is one flange area and Asy the web area in cm², and T is the fillet area per
-            // root radius; lengths from db_ are divided down from mm.
+            // Ast is one flange area, Asy the web area and T the area of one root fillet, in cm²;
+            // Asz is the web's clear height in cm. Lengths from db_ are divided down from mm.
             float Ast, Asz, Asy, T;
             float fyd;
 
